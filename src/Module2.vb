@@ -1,6 +1,6 @@
 Option Explicit On
 Imports VMPCL
-Module Module2
+Partial Module Module2
 
   ''' <summary>
   ''' Set by frmPromType to "Encrypt" or "Shredder"; only "Encrypt" opens frmEncrypt.

@@ -2,7 +2,7 @@ Option Explicit On
 ''' <summary>
 ''' Its regShellExt flag is checked and set by frmFileOrFolder on x86.
 ''' </summary>
-Module Module3
+Partial Module Module3
 
   'Register Shell extension
   Public MyClsRegShellExtension As clsRegShellExtension

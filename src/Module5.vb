@@ -11,6 +11,7 @@ Module Module5
         Public Function shredFiles(ByVal FileName As String, ByVal ProgressBarName As ProgressBar) As Boolean
 
             Try
+                rdlen = 0
 
                 ' Clears read-only and other attributes so the file can be opened for writing and
                 ' then deleted.

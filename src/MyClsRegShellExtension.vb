@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
-Module Module3
+Partial Module Module3
 
-    Public Class MyClsRegShellExtension
+    Public Class clsRegShellExtension
 
 
         ' Our ClassID for out shell extension ...

@@ -102,7 +102,7 @@ Public Class frmShred
         If MessageBox.Show("Shredded files will impossibly be recovered, do you want really to delete the files?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then Exit Sub
         Dim Result As Boolean
         StartWork()
-        For Each ObjLVI In livSelFile.Items
+        For Each ObjLVI In New ArrayList(livSelFile.Items)
             Try
                 Me.sbpDec.Text = ObjLVI.Text
                 Application.DoEvents()
