@@ -217,12 +217,13 @@ Public Class ItemPanel
         For Each item As BaseItem In Items
             If Not item.Visible Then Continue For
             If item.BeginGroup Then nearEnd += 8
-            Dim preferred As Size = item.View.GetPreferredSize(Size.Empty)
+            ' Room for a line of text or a 16-pixel image.
+            Dim height As Integer = Math.Max(item.View.Font.Height, 16) + 8
             If vertical Then
-                item.View.SetBounds(area.Left, nearEnd, area.Width, preferred.Height)
-                nearEnd += preferred.Height + ItemSpacing
+                item.View.SetBounds(area.Left, nearEnd, area.Width, height)
+                nearEnd += height + ItemSpacing
             Else
-                Dim length As Integer = If(item.Width > 0, item.Width, preferred.Width)
+                Dim length As Integer = If(item.Width > 0, item.Width, TextRenderer.MeasureText(item.Text, item.View.Font).Width + 8)
                 If item.ItemAlignment = eItemAlignment.Far Then
                     farEnd -= length
                     item.View.SetBounds(farEnd, area.Top, length, area.Height)
