@@ -18,8 +18,9 @@ Structure CommandList
 End Structure
 
 ''' <summary>
-''' Registers a file type under Registry.ClassesRoot: its extension, names, icon, and the
-''' commands that open a file of that type.
+''' Registers a file type under the user's own classes, Registry.CurrentUser "Software\Classes"
+''' (Windows merges them into HKEY_CLASSES_ROOT for that user; they need no administrator rights):
+''' its extension, names, icon, and the commands that open a file of that type.
 ''' </summary>
 Public Class FileAssociation
     Private typeData As FileType
@@ -95,7 +96,7 @@ Public Class FileAssociation
     ''' FullName, DefaultIcon, and shell\caption\command = the command followed by "%1").
     ''' </summary>
     Public Sub Create()
-        Dim root As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot
+        Dim root As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Classes")
         Using extensionKey As Microsoft.Win32.RegistryKey = root.CreateSubKey("." & typeData.extension)
             extensionKey.SetValue("", typeData.properName)
             extensionKey.SetValue("Content Type", typeData.contentType)

@@ -23,8 +23,8 @@ Public Class EncryptTests
         ' Indices 0 and 1 are the status images; each file's own icon follows them.
         Assert.Equal(New Integer() {2, 3, 4, 5}, encrypt.livSelFile.Items.Cast(Of ListViewItem).Select(Function(row) row.ImageIndex).ToArray())
         Assert.Equal("4 files selected.", encrypt.sbpDec.Text)
-        Assert.Equal("LockFile", Registry.ClassesRoot.OpenSubKey(".lock").GetValue(""))
-        Assert.Equal(Application.ExecutablePath & " ""%1""", Registry.ClassesRoot.OpenSubKey("LockFile\shell\open\command").GetValue(""))
+        Assert.Equal("LockFile", Registry.CurrentUser.OpenSubKey("Software\Classes\.lock").GetValue(""))
+        Assert.Equal(Application.ExecutablePath & " ""%1""", Registry.CurrentUser.OpenSubKey("Software\Classes\LockFile\shell\open\command").GetValue(""))
     End Sub
 
     <Fact>
