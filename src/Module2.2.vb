@@ -115,7 +115,8 @@ Partial Module Module2
 
         ''' <summary>
         ''' Writes the .lock file FileName back without ".lock" and removes it. A wrong password
-        ''' returns False before anything is written.
+        ''' returns False before anything is written; any other failure removes what was written
+        ''' and is thrown on.
         ''' </summary>
         Public Function DecryptFiles(ByVal FileName As String, ByVal Password As String, ByVal ProgressBarName As ProgressBar) As Boolean
             Dim plainName As String = FileName.Substring(0, FileName.Length - ".lock".Length)
@@ -140,7 +141,7 @@ Partial Module Module2
                 Return True
             Catch
                 RemovePartial(target, plainName)
-                Return False
+                Throw
             End Try
         End Function
 

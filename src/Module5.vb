@@ -10,6 +10,7 @@ Module Module5
 
         Public Function shredFiles(ByVal FileName As String, ByVal ProgressBarName As ProgressBar) As Boolean
 
+            Dim fs As FileStream = Nothing
             Try
                 rdlen = 0
 
@@ -19,14 +20,14 @@ Module Module5
                 System.Windows.Forms.Application.DoEvents()
 
 
-                Dim fs As New FileStream(FileName, FileMode.Open, FileAccess.ReadWrite)
+                fs = New FileStream(FileName, FileMode.Open, FileAccess.ReadWrite)
                 Dim flen As Long = fs.Length
 
                 ' Overwrites in 100-byte blocks of zeros. An empty file skips the loop, so the
                 ' progress division never runs with zero.
                 Do While rdlen < flen
                     fs.Write(bin, 0, 100)
-                    rdlen = Convert.ToInt32(rdlen + len)
+                    rdlen = rdlen + len
                     ' Clamping keeps the bar at 100 at most, e.g. 1000 counted of 950 bytes gives
                     ' 100.
                     If rdlen > flen Then rdlen = flen
@@ -43,7 +44,8 @@ Module Module5
 
                 Return True
             Catch ex As Exception
-                ' Any failure returns False, and the file may be left in place.
+                ' Any failure closes the file and returns False, and the file may be left in place.
+                If fs IsNot Nothing Then fs.Close()
                 Return False
             End Try
 

@@ -171,6 +171,8 @@ Public Class frmEncrypt
 
                     ObjLVI.Selected = False
                 Catch
+                    ObjLVI.SubItems(1).Text = "Aborted"
+                    ObjLVI.ImageIndex = 1
                 End Try
             Next
             EndWork("Encrypt files finished!")
@@ -202,8 +204,9 @@ Public Class frmEncrypt
                     ObjLVI.EnsureVisible()
                     Application.DoEvents()
 
-                    ' The first failed decrypt stops the run. Later items stay "Pending", and
-                    ' EndWork is skipped, so auto-close does not apply.
+                    ' The first wrong password stops the run. Later items stay "Pending", and
+                    ' EndWork is skipped, so auto-close does not apply. Any other failure marks
+                    ' its row "Aborted" in the Catch.
                     If objFE.IsEncrypted(ObjLVI.Text) Then
                         If objFE.DecryptFiles(ObjLVI.Text, strPWD, pbEncrypt) Then
                             ObjLVI.SubItems(1).Text = "D/ Successfully"
@@ -224,6 +227,8 @@ Public Class frmEncrypt
 
                     ObjLVI.Selected = False
                 Catch
+                    ObjLVI.SubItems(1).Text = "Aborted"
+                    ObjLVI.ImageIndex = 1
                 End Try
 
             Next

@@ -65,8 +65,11 @@ Public Class frmShred
                             arrItem(0) = file
                             arrItem(1) = "Pending"
                             ObjLVI = New ListViewItem(arrItem)
-                            Me.ILShred.Images.Add(MyClsIcon.GetDefaultIcon(arrItem(0), MyClsIcon.IconSize.SMALL, ""))
-                            ObjLVI.ImageIndex = Me.ILShred.Images.Count - 1
+                            Dim ObjIcon As Icon = MyClsIcon.GetDefaultIcon(arrItem(0), MyClsIcon.IconSize.SMALL, "")
+                            If Not ObjIcon Is Nothing Then
+                                Me.ILShred.Images.Add(ObjIcon)
+                                ObjLVI.ImageIndex = Me.ILShred.Images.Count - 1
+                            End If
                             Me.livSelFile.Items.Add(ObjLVI)
                             Application.DoEvents()
 
@@ -132,6 +135,8 @@ Public Class frmShred
                 End If
 
             Catch
+                ObjLVI.SubItems(1).Text = "Aborted"
+                ObjLVI.ImageIndex = 0
             End Try
         Next
         ' When no folder was chosen, SelFolders is Nothing and the loop throws, which this Try
@@ -152,9 +157,13 @@ Public Class frmShred
     Private Sub delFolderes()
         Dim strFolder As String
         For Each strFolder In SelFolders
-            ' With True the folder is deleted together with anything still left in it, using an
-            ' ordinary delete.
-            Directory.Delete(strFolder, True)
+            ' A folder that still holds a file, such as one whose shred failed, is kept; an
+            ' emptied folder is deleted with its empty subfolders. A failed delete skips only
+            ' that folder.
+            Try
+                If Directory.GetFiles(strFolder, "*", SearchOption.AllDirectories).Length = 0 Then Directory.Delete(strFolder, True)
+            Catch
+            End Try
             Application.DoEvents()
         Next
     End Sub

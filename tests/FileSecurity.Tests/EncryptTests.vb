@@ -79,6 +79,30 @@ Public Class EncryptTests
     End Sub
 
     <Fact>
+    Public Sub ADecryptThatFailsForAnotherReasonMarksItsRowAbortedAndGoesOn()
+        Dim folder As String = NewFolder()
+        Dim a As String = NewFile(folder, "a.txt", "first"), b As String = NewFile(folder, "b.txt", "second")
+        Dim crypt As New MyClsEncryptFile
+        Assert.True(crypt.EncryptFiles(a, "secret", New ProgressBar))
+        Assert.True(crypt.EncryptFiles(b, "secret", New ProgressBar))
+        Dim encrypt As frmEncrypt = OpenOn(Of frmEncrypt)(a & ".lock", b & ".lock")
+        encrypt.chkAutoClose.Checked = False
+        AnswerPassword("secret")
+        Dim warned As Timer = AnswerDialog("OK")
+
+        ' Another program holds a file of a's name open, so a cannot be written back.
+        Using open As New FileStream(a, FileMode.Create, FileAccess.Write, FileShare.None)
+            encrypt.btnDecryptData.PerformClick()
+        End Using
+
+        Assert.True(warned.Enabled)
+        Assert.Equal(New String() {"Aborted", "D/ Successfully"}, RowTexts(encrypt.livSelFile, 1))
+        Assert.Equal(1, encrypt.livSelFile.Items(0).ImageIndex)
+        Assert.True(File.Exists(a & ".lock"))
+        Assert.Equal("second", File.ReadAllText(b))
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyListOrNoPasswordRunsNothing()
         Dim encrypt As frmEncrypt = OpenOn(Of frmEncrypt)()
         Dim told As Timer = AnswerDialog("OK")

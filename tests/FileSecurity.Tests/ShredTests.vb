@@ -42,18 +42,24 @@ Public Class ShredTests
     Public Sub NoOrAFailureKeepsTheRowAndAShreddingFormStaysOpen()
         Dim kept As String = NewFile(NewFolder(), "a.txt", "a")
         Dim missing As String = Path.Combine(NewFolder(), "missing.txt")
-        Dim shred As frmShred = OpenOn(Of frmShred)(kept, missing)
+        Dim folder As String = NewFolder()
+        Dim inUse As String = NewFile(folder, "in use.txt", "data")
+        Dim shred As frmShred = OpenOn(Of frmShred)(kept, missing, folder)
         shred.chkDoneClose.Checked = False
 
         AnswerDialog("No")
         shred.btnShred.PerformClick()
-        Assert.Equal(New String() {"Pending", "Pending"}, RowTexts(shred.livSelFile, 1))
+        Assert.Equal(New String() {"Pending", "Pending", "Pending"}, RowTexts(shred.livSelFile, 1))
 
         AnswerDialog("Yes")
-        shred.btnShred.PerformClick()
-        Assert.Equal(New String() {missing}, RowTexts(shred.livSelFile, 0))
-        Assert.Equal("Aborted", shred.livSelFile.Items(0).SubItems(1).Text)
+        ' Another program holds the folder's file open, so its shred fails and the folder keeps it.
+        Using open As New FileStream(inUse, FileMode.Open, FileAccess.Read, FileShare.None)
+            shred.btnShred.PerformClick()
+        End Using
+        Assert.Equal(New String() {missing, inUse}, RowTexts(shred.livSelFile, 0))
+        Assert.Equal(New String() {"Aborted", "Aborted"}, RowTexts(shred.livSelFile, 1))
         Assert.False(File.Exists(kept))
+        Assert.Equal("data", File.ReadAllText(inUse))
 
         ' The Shred button is disabled only while shredding runs.
         shred.btnShred.Enabled = False
