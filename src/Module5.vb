@@ -26,7 +26,7 @@ Module Module5
                 ' Overwrites in 100-byte blocks of zeros. An empty file skips the loop, so the
                 ' progress division never runs with zero.
                 Do While rdlen < flen
-                    fs.Write(bin, 0, 100)
+                    fs.Write(bin, 0, len)
                     rdlen = rdlen + len
                     ' Clamping keeps the bar at 100 at most, e.g. 1000 counted of 950 bytes gives
                     ' 100.
