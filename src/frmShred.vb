@@ -2,14 +2,14 @@ Imports System.IO
 Imports VMPCL
 
 Public Class frmShred
-    ''' <summary>
-    ''' Holds the folders the user chose, so they can be removed once their files have been
-    ''' shredded.
-    ''' </summary>
     Dim objMyClsShredFiles As New MyClsShredFiles()
     Dim arrItem(1) As String
     Dim ObjLVI As ListViewItem
     Dim objGetFolderFiles As New getFolderFiles()
+    ''' <summary>
+    ''' Holds the folders the user chose, so they can be removed once their files have been
+    ''' shredded.
+    ''' </summary>
     Dim SelFolders() As String
 
     Private Sub frmShred_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -103,7 +103,6 @@ Public Class frmShred
 
     Private Sub btnShred_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShred.Click
         If MessageBox.Show("Shredded files will impossibly be recovered, do you want really to delete the files?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then Exit Sub
-        Dim Result As Boolean
         StartWork()
         For Each ObjLVI In New ArrayList(livSelFile.Items)
             Try
@@ -124,9 +123,7 @@ Public Class frmShred
 
                 Application.DoEvents()
 
-                Result = objMyClsShredFiles.shredFiles(ObjLVI.Text, pbEncrypt)
-
-                If Result = True Then
+                If objMyClsShredFiles.shredFiles(ObjLVI.Text, pbEncrypt) Then
                     ' Rows are removed once shredded, so only failed rows stay in the list.
                     ObjLVI.Remove()
                 Else
